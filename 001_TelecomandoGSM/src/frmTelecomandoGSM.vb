@@ -47,23 +47,23 @@ Public Class frmTelecomandoGSM
         Dim CentMsg, NumSMS1, NumSMS2, Numsms3 As String
         ' The masks keep digits only (ExcludePromptAndLiterals), at most 11 of them, so padding
         ' makes every number exactly 11 characters. Example: a 10-digit number gets one trailing
-        ' space.
+        ' space. The checks below test the digits as typed, before padding.
         CentMsg = mskCentromsg.Text + Space(11 - mskCentromsg.Text.Length)
         NumSMS1 = mskNumerosms1.Text + Space(11 - mskNumerosms1.Text.Length)
         NumSMS2 = mskNumerosms2.Text + Space(11 - mskNumerosms2.Text.Length)
         Numsms3 = mskNumerosms3.Text + Space(11 - mskNumerosms3.Text.Length)
 
         ' detecta numeros de telefones inválidos
-        If CentMsg.Length < 10 Then
+        If mskCentromsg.Text.Length < 10 Then
             MsgBox("Número da central de mensagens inválido!", MsgBoxStyle.Information, "Erro")
             Exit Sub
-        ElseIf NumSMS1.Length < 10 Then
+        ElseIf mskNumerosms1.Text.Length < 10 Then
             MsgBox("Número SMS 1 inválido!", MsgBoxStyle.Information, "Erro")
             Exit Sub
-        ElseIf NumSMS2.Length < 10 Then
+        ElseIf mskNumerosms2.Text.Length < 10 Then
             MsgBox("Número SMS 2 inválido!", MsgBoxStyle.Information, "Erro")
             Exit Sub
-        ElseIf Numsms3.Length < 10 Then
+        ElseIf mskNumerosms3.Text.Length < 10 Then
             MsgBox("Número SMS 3 inválido!", MsgBoxStyle.Information, "Erro")
             Exit Sub
         End If

@@ -27,7 +27,6 @@ Partial Class ProtocoloSerial
         '
         'SerialPort
         '
-        Me.SerialPort.ParityReplace = CType(0, Byte)
         '
         'Timer
         '

@@ -206,7 +206,8 @@ AbrirPorta_ERROR:
 
                 MsgBox("Erro de comunicação serial. Sem resposta.", MsgBoxStyle.Critical, "Erro de comunicação")
                 sucesso = False
-
+            Else
+                RaiseEvent FrameRecebido(FrameRx)
             End If
             ' Stopped here so a later tick cannot raise ErroDeComunicacao after a matched reply.
             Timer.Enabled = False

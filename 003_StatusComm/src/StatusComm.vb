@@ -91,7 +91,9 @@ Public Class StatusComm
         pctComm.Image = ImageList1.Images(0)
         lblSatusComm.Text = "Erro de comunicação."
         ' There is no guard here, so an error during a success countdown replaces the text and
-        ' restarts the full 2000 ms.
+        ' restarts the full 2000 ms. The timer is stopped first, as setting the same Interval
+        ' again does not restart it under Mono.
+        Timer1.Enabled = False
         Timer1.Interval = 2000
         Timer1.Enabled = True
 
