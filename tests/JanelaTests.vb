@@ -149,11 +149,16 @@ Public Class JanelaTests
         Using placa As New Placa(), janela = JanelaPrincipal()
             Preencher(janela)
             Responder(AddressOf CType(Campo(janela, "btnSalvar"), Button).PerformClick, arquivo)
-            Dim campos = IO.File.ReadAllText(arquivo).Split(";"c)
-            Assert.Equal(42, campos.Length)
-            Assert.Equal({PortaPlaca, "9600", "1", Valores(0), Valores(1)}, campos.Take(5))
-            Assert.Equal({Valores(16), Valores(17)}, campos.Skip(23).Take(2))
-            Assert.Equal({"0", "1", "1", "0", ""}, campos.Skip(37))
+            Dim ordem = {"cmbPortas", "cmbBaudRate", "cmbBandaOperacao", "mskCentromsg", "mskNumerosms1",
+                "txtMensagemE1", "txtMensagemE2", "txtMensagemE3", "txtMensagemE4", "txtMensagemS1", "txtMensagemS2",
+                "txtMensagemS3", "txtMensagemS4", "txtMensagem1", "txtMensagem2", "mskNumerosms2", "mskNumerosms3",
+                "cmbNumeros1", "cmbNumeros2", "cmbNumeros3", "cmbNumeros4", "txtUnidade1", "txtUnidade2",
+                "mskFundoEscala1", "mskFundoEscala2", "mskValorAlto1", "mskValorAlto2", "mskValorBaixo1", "mskValorBaixo2",
+                "cmbPorEvento1", "cmbPorEvento2", "cmbPorTempo1", "cmbPorTempo2", "mskTempo1", "mskTempo2",
+                "cmbEnviarPara1", "cmbEnviarPara2", "cmbComandoE1", "cmbComandoE2", "cmbComandoE3", "cmbComandoE4"}
+            Dim valor = Function(nome As String) If(Escolhas.Contains(nome), Indices(Array.IndexOf(Escolhas, nome)).ToString(),
+                If(Textos.Contains(nome), Valores(Array.IndexOf(Textos, nome)), CType(Campo(janela, nome), Control).Text))
+            Assert.Equal(String.Concat(ordem.Select(Function(nome) valor(nome) & ";")), IO.File.ReadAllText(arquivo))
 
             Using outra = JanelaPrincipal()
                 For Each nome In Textos
