@@ -6,4 +6,6 @@
 # Usage: stubs/board.sh [port, default /dev/ttyUSB7] [record, default /tmp/board.rec]
 port=${1:-/dev/ttyUSB7}
 record=${2:-/tmp/board.rec}
-exec socat PTY,link="$port",raw,echo=0 SYSTEM:"tee -a '$record'"
+# tee writes the record before the echo (its stderr, sent back to socat through a pipe), so a
+# byte that came back is already in the record.
+exec socat PTY,link="$port",raw,echo=0 SYSTEM:"tee -a '$record' /dev/stderr 2>&1 >/dev/null",pipes

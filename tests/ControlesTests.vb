@@ -18,8 +18,11 @@ Public Class ControlesTests
         Using placa As New Placa(), protocolo = AbertoNaPlaca()
             Dim recebido As Byte() = Nothing
             AddHandler protocolo.FrameRecebido, Sub(frame) recebido = frame
-            Assert.True(protocolo.SendFrame(enviado, {1, 2, 3}))
+            Dim achou = False
+            Dim mensagens = Responder(Sub() achou = protocolo.SendFrame(enviado, {1, 2, 3}))
             protocolo.FecharPorta()
+            Assert.Empty(mensagens)
+            Assert.True(achou)
             Assert.Equal(New Byte() {1, 2, 3}, recebido)
             Assert.Equal(enviado, placa.Recebido())
         End Using
