@@ -6,7 +6,7 @@ Public Class ControlesTests
 
     Private Shared Function AbertoNaPlaca() As ProtocoloSerial
         Dim serial As New ProtocoloSerial With {.PortaSerial = PortaPlaca, .BaudRate = 9600}
-        Assert.True(serial.AbrirPorta())
+        Assert.Empty(Responder(Sub() Assert.True(serial.AbrirPorta())))
         Return serial
     End Function
 
