@@ -226,7 +226,7 @@ SendFrame_ERROR:
 
     ''' <summary>
     ''' Each byte must equal the expected byte at position Estado. A mismatch restarts matching at
-    ''' position 0, so leading noise is skipped.
+    ''' position 0, where the same byte is checked again as a new start, so leading noise is skipped.
     ''' </summary>
     Public Sub ByteRx(ByVal _Byte As Byte)
         ' With E2pRead set, only the first three bytes are matched. After that, bytes are stored
@@ -239,6 +239,7 @@ SendFrame_ERROR:
 
             Else
                 Estado = 0
+                If _Byte = _FrameReceive(0) Then FrameRx(0) = _Byte : Estado = 1
 
 
             End If
