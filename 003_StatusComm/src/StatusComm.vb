@@ -45,6 +45,8 @@ Public Class StatusComm
         lblSatusComm.Text = "Status da comunicação serial."
         ' Zero must lie within ValorInicial..ValorFinal for this reset.
         ProgressBar1.Value = 0
+        ' A hide countdown left from the previous transfer is stopped, so it cannot hide this one.
+        Timer1.Enabled = False
         RaiseEvent Aparecer()
     End Sub
     Public Sub [Start]() 'Função para iniciar a troca de informações 
