@@ -127,6 +127,21 @@ Public Class JanelaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Enviar_CampoNumericoVazioAvisaEFechaAPorta()
+        Using placa As New Placa(), janela = JanelaPrincipal()
+            Preencher(janela)
+            Dim enviar As Button = Campo(janela, "btnEnviar")
+            CType(Campo(janela, "mskFundoEscala1"), Control).Text = ""
+            Assert.Single(Responder(AddressOf enviar.PerformClick))
+            Assert.False(PortaAberta(janela))
+            Assert.Equal("Erro de comunicação.", CType(Campo(janela, "lblSatusComm"), Label).Text)
+            CType(Campo(janela, "mskFundoEscala1"), Control).Text = Valores(16)
+            Assert.Empty(Responder(AddressOf enviar.PerformClick))
+            Assert.Equal(FrameEsperado(), placa.Recebido())
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("btnREC", "REC", 3)>
     <InlineData("btnPlay", "PLAY", 1)>

@@ -84,6 +84,9 @@ Public Class frmTelecomandoGSM
             MsgBox("Erro ao abrir a porta serial. Ela pode estar sendo utilizada por outro aplicativo!", MsgBoxStyle.Information, "Erro")
             Exit Sub
         End If
+        ' From here on a field that fails below (an empty number, or a text longer than its slot)
+        ' goes to Enviar_ERROR, which shows the error and closes the port again.
+        On Error GoTo Enviar_ERROR
         'mostra status  comunicação
         StatusComm1.ValorFinal = 284
         StatusComm1.CommPort = cmbPortas.Text
@@ -367,6 +370,12 @@ Public Class frmTelecomandoGSM
 
         StatusComm1.EndStatus()
         ProtocoloSerial1.FecharPorta()
+        Exit Sub
+
+Enviar_ERROR:
+        StatusComm1.CommError()
+        ProtocoloSerial1.FecharPorta()
+        MsgBox(Err.Description, MsgBoxStyle.Information, "Erro")
     End Sub
 
     Private Sub StatusComm1_Aparecer() Handles StatusComm1.Aparecer
@@ -509,10 +518,6 @@ Public Class frmTelecomandoGSM
         ' The caption is the only state. "REC" means the next click starts recording, so renaming
         ' the caption changes the behaviour.
         If btnREC.Text = "REC" Then
-            btnREC.Text = "STOP"
-            ' The caption flips before the port checks, so an early Exit Sub still leaves the
-            ' button showing the other state.
-            btnREC.ImageIndex = 6
             'trama de dados para gravação começar
             'ABh=170 + AAh=171 + len(MSB)+ len(LSB) + ID + [dados(n)] + checksum + FB
             '+ id = 3 + no data + checksum + FB
@@ -539,6 +544,8 @@ Public Class frmTelecomandoGSM
                 MsgBox("Erro ao abrir a porta serial. Ela pode estar sendo utilizada por outro aplicativo!", MsgBoxStyle.Information, "Erro")
                 Exit Sub
             End If
+            btnREC.Text = "STOP"
+            btnREC.ImageIndex = 6
             'mostra status  comunicação
             StatusComm1.ValorFinal = 6
             StatusComm1.CommPort = cmbPortas.Text
@@ -566,8 +573,6 @@ Public Class frmTelecomandoGSM
             StatusComm1.EndStatus()
             ProtocoloSerial1.FecharPorta()
         Else
-            btnREC.Text = "REC"
-            btnREC.ImageIndex = 4
             'trama de dados para gravação começar
             'ABh=170 + AAh=171 + len(MSB)+ len(LSB) + ID + [dados(n)] + checksum + FB
             '+ id = 3 + no data + checksum + FB
@@ -592,6 +597,8 @@ Public Class frmTelecomandoGSM
                 MsgBox("Erro ao abrir a porta serial. Ela pode estar sendo utilizada por outro aplicativo!", MsgBoxStyle.Information, "Erro")
                 Exit Sub
             End If
+            btnREC.Text = "REC"
+            btnREC.ImageIndex = 4
             'mostra status  comunicação
             StatusComm1.ValorFinal = 6
             StatusComm1.CommPort = cmbPortas.Text
@@ -633,8 +640,6 @@ Public Class frmTelecomandoGSM
         ' The caption "PLAY" selects the start frame. ImageIndex 6 is STOP.png and 5 is PLAY.png
         ' in ImageList1.
         If btnPlay.Text = "PLAY" Then
-            btnPlay.Text = "STOP"
-            btnPlay.ImageIndex = 6
             'trama de dados para gravação começar
             'ABh=170 + AAh=171 + len(MSB)+ len(LSB) + ID + [dados(n)] + checksum + FB
             '+ id = 3 + no data + checksum + FB
@@ -659,6 +664,8 @@ Public Class frmTelecomandoGSM
                 MsgBox("Erro ao abrir a porta serial. Ela pode estar sendo utilizada por outro aplicativo!", MsgBoxStyle.Information, "Erro")
                 Exit Sub
             End If
+            btnPlay.Text = "STOP"
+            btnPlay.ImageIndex = 6
             'mostra status  comunicação
             StatusComm1.ValorFinal = 6
             StatusComm1.CommPort = cmbPortas.Text
@@ -684,8 +691,6 @@ Public Class frmTelecomandoGSM
             StatusComm1.EndStatus()
             ProtocoloSerial1.FecharPorta()
         Else
-            btnPlay.Text = "PLAY"
-            btnPlay.ImageIndex = 5
             'trama de dados para gravação começar
             'ABh=170 + AAh=171 + len(MSB)+ len(LSB) + ID + [dados(n)] + checksum + FB
             '+ id = 3 + no data + checksum + FB
@@ -710,6 +715,8 @@ Public Class frmTelecomandoGSM
                 MsgBox("Erro ao abrir a porta serial. Ela pode estar sendo utilizada por outro aplicativo!", MsgBoxStyle.Information, "Erro")
                 Exit Sub
             End If
+            btnPlay.Text = "PLAY"
+            btnPlay.ImageIndex = 5
             'mostra status  comunicação
             StatusComm1.ValorFinal = 6
             StatusComm1.CommPort = cmbPortas.Text
