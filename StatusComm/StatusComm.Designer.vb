@@ -33,7 +33,7 @@ Partial Class StatusComm
         Me.lblPorta = New System.Windows.Forms.Label()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
-        Me.lblSatusComm = New System.Windows.Forms.Label()
+        Me.lblStatusComm = New System.Windows.Forms.Label()
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.pctComm = New System.Windows.Forms.PictureBox()
         Me.GroupBox1.SuspendLayout()
@@ -151,24 +151,24 @@ Partial Class StatusComm
         'GroupBox2
         '
         Me.GroupBox2.BackColor = System.Drawing.Color.Transparent
-        Me.GroupBox2.Controls.Add(Me.lblSatusComm)
+        Me.GroupBox2.Controls.Add(Me.lblStatusComm)
         Me.GroupBox2.Location = New System.Drawing.Point(3, -1)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(267, 29)
         Me.GroupBox2.TabIndex = 9
         Me.GroupBox2.TabStop = False
         '
-        'lblSatusComm
+        'lblStatusComm
         '
-        Me.lblSatusComm.BackColor = System.Drawing.Color.Transparent
-        Me.lblSatusComm.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSatusComm.ForeColor = System.Drawing.Color.Black
-        Me.lblSatusComm.Location = New System.Drawing.Point(6, 9)
-        Me.lblSatusComm.Name = "lblSatusComm"
-        Me.lblSatusComm.Size = New System.Drawing.Size(255, 17)
-        Me.lblSatusComm.TabIndex = 0
-        Me.lblSatusComm.Text = "Status da comunicação serial"
-        Me.lblSatusComm.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblStatusComm.BackColor = System.Drawing.Color.Transparent
+        Me.lblStatusComm.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblStatusComm.ForeColor = System.Drawing.Color.Black
+        Me.lblStatusComm.Location = New System.Drawing.Point(6, 9)
+        Me.lblStatusComm.Name = "lblStatusComm"
+        Me.lblStatusComm.Size = New System.Drawing.Size(255, 17)
+        Me.lblStatusComm.TabIndex = 0
+        Me.lblStatusComm.Text = "Status da comunicação serial"
+        Me.lblStatusComm.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'ImageList1
         '
@@ -223,7 +223,7 @@ Partial Class StatusComm
     Friend WithEvents lblPorta As System.Windows.Forms.Label
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents lblSatusComm As System.Windows.Forms.Label
+    Friend WithEvents lblStatusComm As System.Windows.Forms.Label
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
 
 End Class

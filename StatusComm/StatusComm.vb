@@ -42,7 +42,7 @@ Public Class StatusComm
 #Region "Public Functions"
     Public Sub ShowStatus() 'Função para mostrar o conteiner
         pctComm.Image = ImageList1.Images(0)
-        lblSatusComm.Text = "Status da comunicação serial."
+        lblStatusComm.Text = "Status da comunicação serial."
         ' Zero must lie within ValorInicial..ValorFinal for this reset.
         ProgressBar1.Value = 0
         ' A hide countdown left from the previous transfer is stopped, so it cannot hide this one.
@@ -51,14 +51,14 @@ Public Class StatusComm
     End Sub
     Public Sub [Start]() 'Função para iniciar a troca de informações 
         pctComm.Image = ImageList1.Images(0)
-        lblSatusComm.Text = "Estabelecendo a comunicação..."
+        lblStatusComm.Text = "Estabelecendo a comunicação..."
     End Sub
     Public Sub EndStatus() 'Função para encerrar 
         ' While a hide countdown is running, for example after CommError, the error text stays and
         ' the countdown is not restarted.
         If Timer1.Enabled = False Then
             pctComm.Image = ImageList1.Images(0)
-            lblSatusComm.Text = "Comunicação efetuada com sucesso."
+            lblStatusComm.Text = "Comunicação efetuada com sucesso."
             Timer1.Interval = 2000
             Timer1.Enabled = True
         End If
@@ -91,7 +91,7 @@ Public Class StatusComm
 
     Public Sub CommError()
         pctComm.Image = ImageList1.Images(0)
-        lblSatusComm.Text = "Erro de comunicação."
+        lblStatusComm.Text = "Erro de comunicação."
         ' There is no guard here, so an error during a success countdown replaces the text and
         ' restarts the full 2000 ms. The timer is stopped first, as setting the same Interval
         ' again does not restart it under Mono.

@@ -69,7 +69,7 @@ Partial Public Class frmTelecomandoGSM
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.btnSalvar = New System.Windows.Forms.Button()
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
-        Me.Button4 = New System.Windows.Forms.Button()
+        Me.btnAbrir = New System.Windows.Forms.Button()
         Me.btnEnviar = New System.Windows.Forms.Button()
         Me.cmbBandaOperacao = New System.Windows.Forms.ComboBox()
         Me.Label24 = New System.Windows.Forms.Label()
@@ -638,19 +638,19 @@ Partial Public Class frmTelecomandoGSM
         Me.ImageList1.Images.SetKeyName(5, "PLAY.png")
         Me.ImageList1.Images.SetKeyName(6, "STOP.png")
         '
-        'Button4
+        'btnAbrir
         '
-        Me.Button4.BackColor = System.Drawing.Color.White
-        Me.Button4.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button4.ImageIndex = 2
-        Me.Button4.ImageList = Me.ImageList1
-        Me.Button4.Location = New System.Drawing.Point(12, 7)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(86, 51)
-        Me.Button4.TabIndex = 3
-        Me.Button4.Text = "Abrir"
-        Me.Button4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.Button4.UseVisualStyleBackColor = False
+        Me.btnAbrir.BackColor = System.Drawing.Color.White
+        Me.btnAbrir.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnAbrir.ImageIndex = 2
+        Me.btnAbrir.ImageList = Me.ImageList1
+        Me.btnAbrir.Location = New System.Drawing.Point(12, 7)
+        Me.btnAbrir.Name = "btnAbrir"
+        Me.btnAbrir.Size = New System.Drawing.Size(86, 51)
+        Me.btnAbrir.TabIndex = 3
+        Me.btnAbrir.Text = "Abrir"
+        Me.btnAbrir.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.btnAbrir.UseVisualStyleBackColor = False
         '
         'btnEnviar
         '
@@ -1371,7 +1371,7 @@ Partial Public Class frmTelecomandoGSM
         Me.Controls.Add(Me.StatusComm1)
         Me.Controls.Add(Me.tabControl1)
         Me.Controls.Add(Me.btnSalvar)
-        Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.btnAbrir)
         Me.Controls.Add(Me.ProtocoloSerial1)
         Me.Controls.Add(Me.btnEnviar)
         Me.Controls.Add(Me.grpConfiguracoesPC)
@@ -1443,7 +1443,7 @@ Partial Public Class frmTelecomandoGSM
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents btnSalvar As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents btnAbrir As System.Windows.Forms.Button
     Friend WithEvents cmbBandaOperacao As System.Windows.Forms.ComboBox
     Friend WithEvents Label24 As System.Windows.Forms.Label
     Friend WithEvents tabControl1 As System.Windows.Forms.TabControl

@@ -388,7 +388,7 @@ Enviar_ERROR:
 
 
     ''' <summary>
-    ''' Saves 41 fields, each followed by ";", in the fixed order that Button4_Click reads back.
+    ''' Saves 41 fields, each followed by ";", in the fixed order that btnAbrir_Click reads back.
     ''' Combo boxes are stored as SelectedIndex, and numbers as the digits kept by the masks.
     ''' </summary>
     Private Sub btnSalvar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalvar.Click
@@ -426,7 +426,7 @@ Enviar_ERROR:
     ''' <summary>
     ''' Loads a file written by btnSalvar_Click and fills the controls by field position.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub btnAbrir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbrir.Click
         Dim astr, target As String
         ' Only entries 0..40 are filled by a well-formed file. More than 86 separators would index
         ' past the array.

@@ -96,7 +96,7 @@ Public Class ControlesTests
     <Fact>
     Public Sub StatusComm_ErroReiniciaAContagemEFimNaoApagaOErro()
         Using painel As New StatusComm.StatusComm
-            Dim texto As Label = Campo(painel, "lblSatusComm")
+            Dim texto As Label = Campo(painel, "lblStatusComm")
             Dim escondidas = 0
             AddHandler painel.Esconder, Sub() escondidas += 1
 

@@ -122,7 +122,7 @@ Public Class JanelaTests
 
             Assert.Equal({"Erro de comunicação serial. Sem resposta."}, mensagens)
             Assert.Equal({CByte(202)}, placa.Recebido())
-            Assert.Equal("Erro de comunicação.", CType(Campo(janela, "lblSatusComm"), Label).Text)
+            Assert.Equal("Erro de comunicação.", CType(Campo(janela, "lblStatusComm"), Label).Text)
             Assert.False(PortaAberta(janela))
         End Using
     End Sub
@@ -135,7 +135,7 @@ Public Class JanelaTests
             CType(Campo(janela, "mskFundoEscala1"), Control).Text = ""
             Assert.Single(Responder(AddressOf enviar.PerformClick))
             Assert.False(PortaAberta(janela))
-            Assert.Equal("Erro de comunicação.", CType(Campo(janela, "lblSatusComm"), Label).Text)
+            Assert.Equal("Erro de comunicação.", CType(Campo(janela, "lblStatusComm"), Label).Text)
             CType(Campo(janela, "mskFundoEscala1"), Control).Text = Valores(16)
             Assert.Empty(Responder(AddressOf enviar.PerformClick))
             Assert.Equal(FrameEsperado(), placa.Recebido())
@@ -182,7 +182,7 @@ Public Class JanelaTests
                 For Each nome In Escolhas
                     CType(Campo(outra, nome), ComboBox).SelectedIndex = -1
                 Next
-                Responder(AddressOf CType(Campo(outra, "Button4"), Button).PerformClick, arquivo)
+                Responder(AddressOf CType(Campo(outra, "btnAbrir"), Button).PerformClick, arquivo)
                 Assert.Equal(Valores, Textos.Select(Function(nome) CType(Campo(outra, nome), Control).Text))
                 Assert.Equal(Indices, Escolhas.Select(Function(nome) CType(Campo(outra, nome), ComboBox).SelectedIndex))
                 Assert.Equal(PortaPlaca, CType(Campo(outra, "cmbPortas"), ComboBox).Text)
@@ -199,7 +199,7 @@ Public Class JanelaTests
             CType(Membro(janela, "SaveFileDialog1"), FileDialog).FileName = arquivo
             CType(Membro(janela, "OpenFileDialog1"), FileDialog).FileName = arquivo
             Responder(AddressOf CType(Campo(janela, "btnSalvar"), Button).PerformClick)
-            Responder(AddressOf CType(Campo(janela, "Button4"), Button).PerformClick)
+            Responder(AddressOf CType(Campo(janela, "btnAbrir"), Button).PerformClick)
             Assert.Equal(String.Join(";", Valores) & ";", IO.File.ReadAllText(arquivo))
             Assert.Equal("", CType(Campo(janela, "mskCentromsg"), Control).Text)
             Assert.Equal(0, CType(Campo(janela, "cmbBandaOperacao"), ComboBox).SelectedIndex)
