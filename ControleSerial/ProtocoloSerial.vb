@@ -8,7 +8,7 @@ Public Class ProtocoloSerial
 #Region "Comandos do Sistema "
 
     ''' <summary>
-    ''' Command codes. Each one has a matching ...Lengt constant below that gives its parameter size
+    ''' Command codes. Each one has a matching ...Length constant below that gives its parameter size
     ''' in bytes.
     ''' </summary>
     Const ProductIDLong = 0
@@ -17,18 +17,18 @@ Public Class ProtocoloSerial
     Const ChannelNumber = 64
     Const ServerClientMode = 65
     Const BaudRateLow = 66
-    Const BaudRateHight = 67
+    Const BaudRateHigh = 67
     Const Control0 = 69
     Const FrequencyOffset = 70
     Const CMDDataRxDisable = 75
     Const TransmitRetries = 76
-    Const BroadCastAttemps = 77
+    Const BroadCastAttempts = 77
     Const APIControl = 86
-    Const InfertfaceTimeout = 88
+    Const InterfaceTimeout = 88
     Const SyncChannel = 90
     Const RFPacketSize = 91
     Const CTSOn = 92
-    Const CTsOff = 93
+    Const CTSOff = 93
     Const MaxPower = 99
     Const ModemMode = 110
     Const Parity = 111
@@ -49,40 +49,40 @@ Public Class ProtocoloSerial
 
     ' COMANDOS DO SISTEMA - TAMANHO DOS PARÂMETROS
 
-    Const ProductIDLongLengt = 40
-    Const RangeRefreshLengt = 1
-    Const StopBitDelayLengt = 1
-    Const ChannerNumberLengt = 1
-    Const ServerClientModeLengt = 1
-    Const BaudRateLowLengt = 1
-    Const BaudRateHighLengt = 1
-    Const Control0Lengt = 1
-    Const FrequencyOffsetLengt = 1
-    Const CMDDataRxDisableLengt = 1
-    Const TransmitRetriesLengt = 1
-    Const BroadCastAttempsLengt = 1
-    Const APIControlLengt = 1
-    Const InfertfaceTimeoutLengt = 1
-    Const SyncChannelLengt = 1
-    Const RFPacketSizeLengt = 1
-    Const CTSOnLengt = 1
-    Const CTsOffLengt = 1
-    Const MaxPoxerLengt = 1
-    Const ModemModeLengt = 1
-    Const ParityLengt = 1
-    Const DestinationIDLengt = 6
-    Const SystemIDLengt = 1
-    Const LongRangeModeLengt = 1
-    Const Rs485deLengt = 1
-    Const MacIdLengt = 6
-    Const OriginalMaxPowerLengt = 1
-    Const Rs485ModemModeLengt = 1
-    Const ProductIdShortLengt = 15
-    Const ProtocolStatusLengt = 1
-    Const ReceiveAPILengt = 1
-    Const EnhancedAPIControlLengt = 1
-    Const AutoCalibrateLengt = 1
-    Const DesKeyLengt = 7
+    Const ProductIDLongLength = 40
+    Const RangeRefreshLength = 1
+    Const StopBitDelayLength = 1
+    Const ChannelNumberLength = 1
+    Const ServerClientModeLength = 1
+    Const BaudRateLowLength = 1
+    Const BaudRateHighLength = 1
+    Const Control0Length = 1
+    Const FrequencyOffsetLength = 1
+    Const CMDDataRxDisableLength = 1
+    Const TransmitRetriesLength = 1
+    Const BroadCastAttemptsLength = 1
+    Const APIControlLength = 1
+    Const InterfaceTimeoutLength = 1
+    Const SyncChannelLength = 1
+    Const RFPacketSizeLength = 1
+    Const CTSOnLength = 1
+    Const CTSOffLength = 1
+    Const MaxPowerLength = 1
+    Const ModemModeLength = 1
+    Const ParityLength = 1
+    Const DestinationIDLength = 6
+    Const SystemIDLength = 1
+    Const LongRangeModeLength = 1
+    Const Rs485deLength = 1
+    Const MacIdLength = 6
+    Const OriginalMaxPowerLength = 1
+    Const Rs485ModemModeLength = 1
+    Const ProductIdShortLength = 15
+    Const ProtocolStatusLength = 1
+    Const ReceiveAPILength = 1
+    Const EnhancedAPIControlLength = 1
+    Const AutoCalibrateLength = 1
+    Const DesKeyLength = 7
 
 
 #End Region
