@@ -44,14 +44,14 @@ Public Class frmTelecomandoGSM
         Dim i, flag As Integer
 
         'ajusta os números de telefones do centro de mensagens e números procurados
-        Dim CentMsg, NumSMS1, NumSMS2, Numsms3 As String
+        Dim CentMsg, NumSMS1, NumSMS2, NumSMS3 As String
         ' The masks keep digits only (ExcludePromptAndLiterals), at most 11 of them, so padding
         ' makes every number exactly 11 characters. Example: a 10-digit number gets one trailing
         ' space. The checks below test the digits as typed, before padding.
         CentMsg = mskCentromsg.Text + Space(11 - mskCentromsg.Text.Length)
         NumSMS1 = mskNumerosms1.Text + Space(11 - mskNumerosms1.Text.Length)
         NumSMS2 = mskNumerosms2.Text + Space(11 - mskNumerosms2.Text.Length)
-        Numsms3 = mskNumerosms3.Text + Space(11 - mskNumerosms3.Text.Length)
+        NumSMS3 = mskNumerosms3.Text + Space(11 - mskNumerosms3.Text.Length)
 
         ' detecta numeros de telefones inválidos
         If mskCentromsg.Text.Length < 10 Then
@@ -122,7 +122,7 @@ Public Class frmTelecomandoGSM
         int1 = flag
         int2 = flag + i - 1  'transmite numero sms3
         For flag = int1 To int2
-            data(flag) = Asc(Numsms3.Chars(flag - int1))
+            data(flag) = Asc(NumSMS3.Chars(flag - int1))
         Next
 
         ' The message centre goes after the three SMS numbers in the frame, in a different
