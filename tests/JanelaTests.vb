@@ -1,7 +1,7 @@
 Imports System.Text
 Imports Xunit
 
-''' <summary>The jobs of the main window, run through its buttons as a user runs them.</summary>
+''' <summary>What the main window does, run through its buttons as a user runs them.</summary>
 Public Class JanelaTests
 
     Private Shared ReadOnly Textos As String() = {"mskCentromsg", "mskNumerosms1", "mskNumerosms2", "mskNumerosms3",
